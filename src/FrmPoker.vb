@@ -26,11 +26,11 @@ Public Class FrmPoker
     End Sub
 
     ''' <summary>
-    ''' ProgramPath ends in a backslash so Deal can append file names directly.
+    ''' ProgramPath ends in a slash so Deal can append file names directly.
     ''' </summary>
     Private Sub FrmPoker_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'path
-        ProgramPath = System.IO.Directory.GetCurrentDirectory & "\CardGifs\"
+        ProgramPath = System.IO.Directory.GetCurrentDirectory & "/CardGifs/"
         'populate card numbers
         For intloop As Integer = 0 To CardNumber.GetUpperBound(0)
             ' Numbers 1 to 52 map to files CARDS1.gif to CARDS52.gif.
