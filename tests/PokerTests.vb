@@ -31,8 +31,8 @@ Public Class PokerTests
         Try
             Using form As New Poker.FrmPoker
                 form.Show()
+                Dim pictures = Enumerable.Range(1, 5).Select(Function(i) CType(form.Controls("picCard" & i), PictureBox)).ToList()
                 For deal As Integer = 1 To 2
-                    Dim pictures = Enumerable.Range(1, 5).Select(Function(i) CType(form.Controls("picCard" & i), PictureBox)).ToList()
                     pictures.ForEach(Sub(p) p.Image = Nothing)
                     CType(form.Controls("btnDeal"), Button).PerformClick()
                     Dim cards = pictures.Select(Function(p) p.Image.Width).ToList()
