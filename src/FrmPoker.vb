@@ -18,10 +18,15 @@ Public Class FrmPoker
         Next
 
         ' display the cards
+        If picCard1.Image IsNot Nothing Then picCard1.Image.Dispose()
         picCard1.Image = Image.FromFile(ProgramPath & "CARDS" & CardNumber(0) & ".gif")
+        If picCard2.Image IsNot Nothing Then picCard2.Image.Dispose()
         picCard2.Image = Image.FromFile(ProgramPath & "CARDS" & CardNumber(1) & ".gif")
+        If picCard3.Image IsNot Nothing Then picCard3.Image.Dispose()
         picCard3.Image = Image.FromFile(ProgramPath & "CARDS" & CardNumber(2) & ".gif")
+        If picCard4.Image IsNot Nothing Then picCard4.Image.Dispose()
         picCard4.Image = Image.FromFile(ProgramPath & "CARDS" & CardNumber(3) & ".gif")
+        If picCard5.Image IsNot Nothing Then picCard5.Image.Dispose()
         picCard5.Image = Image.FromFile(ProgramPath & "CARDS" & CardNumber(4) & ".gif")
     End Sub
 
